@@ -89,10 +89,10 @@ Partial Public Class Form1
 
     Private count As Integer
     ''' <summary>
-    ''' Being Integer, these hold at most 2,147,483,647, so a larger value cannot be stored here.
+    ''' Byte counts, as wide as My.Computer.Info gives them.
     ''' </summary>
-    Private freeram As Integer
-    Private totalram As Integer
+    Private freeram As ULong
+    Private totalram As ULong
 
     ''' <summary>
     ''' Every control field below stays Nothing until InitializeComponent has run, so nothing that
@@ -120,4 +120,257 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TextBox1.Text = My.Computer.Name
+        TextBox2.Text = Environment.UserName
+        TextBox3.Text = My.Computer.Info.OSFullName
+        TextBox4.Text = My.Computer.Info.OSPlatform
+        TextBox5.Text = My.Computer.Info.OSVersion
+        lbltgl.Text = My.Settings.tanggal
+        Timer1.Enabled = True
+
+        ' A realtime function saved for startup starts as cmdrealscan starts it, healing when
+        ' "Run with Automatic Heal" was saved.
+        If My.Settings.autoheal = True Then
+            chkautoheal.Checked = True
+        End If
+        If My.Settings.startup = True Or My.Settings.autoheal = True Then
+            cmdrealscan_Click_1(cmdrealscan, e)
+        End If
+    End Sub
+
+    Private Sub chkregedit_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkregedit.CheckedChanged
+        If regedit = False Then
+            regedit = True
+        Else
+            regedit = False
+        End If
+    End Sub
+
+    Private Sub chktaskmanager_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chktaskmanager.CheckedChanged
+        If taskmanager = False Then
+            taskmanager = True
+        Else
+            taskmanager = False
+        End If
+    End Sub
+
+    Private Sub chkcmd_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkcmd.CheckedChanged
+        If cmd = False Then
+            cmd = True
+        Else
+            cmd = False
+        End If
+    End Sub
+
+    Private Sub chkfolderoption_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfolderoption.CheckedChanged
+        If folderoption = False Then
+            folderoption = True
+        Else
+            folderoption = False
+        End If
+    End Sub
+
+    Private Sub chkdisplayprop_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkdisplayprop.CheckedChanged
+        If displayproperties = False Then
+            displayproperties = True
+        Else
+            displayproperties = False
+        End If
+    End Sub
+
+    Private Sub chkcontrolpanel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkcontrolpanel.CheckedChanged
+        If controlpanel = False Then
+            controlpanel = True
+        Else
+            controlpanel = False
+        End If
+    End Sub
+
+    Private Sub chklogoff_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chklogoff.CheckedChanged
+        If logoff = False Then
+            logoff = True
+        Else
+            logoff = False
+        End If
+    End Sub
+
+    Private Sub chkshutdown_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkshutdown.CheckedChanged
+        If shutdown = False Then
+            shutdown = True
+        Else
+            shutdown = False
+        End If
+    End Sub
+
+    Private Sub chkrun_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkrun.CheckedChanged
+        If run = False Then
+            run = True
+        Else
+            run = False
+        End If
+    End Sub
+
+    Private Sub chkrecentdoc_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkrecentdoc.CheckedChanged
+        If recentdoc = False Then
+            recentdoc = True
+        Else
+            recentdoc = False
+        End If
+    End Sub
+
+    Private Sub chkdesktopitem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkdesktopitem.CheckedChanged
+        If desktopitem = False Then
+            desktopitem = True
+        Else
+            desktopitem = False
+        End If
+    End Sub
+
+    Private Sub chkwinkey_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkwinkey.CheckedChanged
+        If winkey = False Then
+            winkey = True
+        Else
+            winkey = False
+        End If
+    End Sub
+
+    Private Sub chkfind_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfind.CheckedChanged
+        If find = False Then
+            find = True
+        Else
+            find = False
+        End If
+    End Sub
+
+    Private Sub chkhidden_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkhidden.CheckedChanged
+        If hidden = False Then
+            hidden = True
+        Else
+            hidden = False
+        End If
+    End Sub
+
+    Private Sub chkfileext_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfileext.CheckedChanged
+        If fileext = False Then
+            fileext = True
+        Else
+            fileext = False
+        End If
+    End Sub
+
+    Private Sub cmddisable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddisable.Click
+        SetChecked(1)
+        MsgBox("The checked settings have been disabled")
+    End Sub
+
+    Private Sub cmdenable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdenable.Click
+        SetChecked(0)
+        MsgBox("The checked settings have been enabled")
+    End Sub
+
+    ''' <summary>
+    ''' Writes Value, 1 to disable or 0 to enable, under both hives for each checked policy, under
+    ''' the keys that the scan reads. Hidden takes Value + 1 and HideFileExt Value, which are the
+    ''' values that the scan counts as disabled and that the heal writes back.
+    ''' </summary>
+    Private Sub SetChecked(ByVal Value As Integer)
+        Const sys As String = "\Software\Microsoft\Windows\CurrentVersion\Policies\System"
+        Const exp As String = "\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
+        Const adv As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
+        If regedit = True Then SetPolicy(sys, "DisableRegistryTools", Value)
+        If taskmanager = True Then SetPolicy(sys, "DisableTaskMgr", Value)
+        If cmd = True Then SetPolicy("\Software\Policies\Microsoft\Windows\System", "DisableCMD", Value)
+        If folderoption = True Then SetPolicy(exp, "NoFolderOptions", Value)
+        If displayproperties = True Then SetPolicy(sys, "NoDispCPL", Value)
+        If controlpanel = True Then SetPolicy(exp, "NoControlPanel", Value)
+        If logoff = True Then SetPolicy(exp, "StartMenuLogOff", Value)
+        If shutdown = True Then SetPolicy(exp, "NoClose", Value)
+        If run = True Then SetPolicy(exp, "NoRun", Value)
+        If recentdoc = True Then SetPolicy(exp, "NoRecentDocsMenu", Value)
+        If desktopitem = True Then SetPolicy(exp, "NoDesktop", Value)
+        If winkey = True Then SetPolicy(exp, "NoWinKeys", Value)
+        If find = True Then SetPolicy(exp, "NoFind", Value)
+        If hidden = True Then Microsoft.Win32.Registry.SetValue(adv, "Hidden", Value + 1)
+        If fileext = True Then Microsoft.Win32.Registry.SetValue(adv, "HideFileExt", Value)
+        If helpandsupport = True Then SetPolicy(exp, "NoSMHelp", Value)
+        If taskbarsetting = True Then SetPolicy(exp, "NoSetTaskbar", Value)
+        If expcontext = True Then SetPolicy(exp, "NoViewContextMenu", Value)
+        If taskcontext = True Then SetPolicy(exp, "NoTrayContextMenu", Value)
+        If Settinganbyk = True Then SetPolicy(exp, "NoSetFolders", Value)
+        If trayitem = True Then SetPolicy(exp, "NoTrayItemsDisplay", Value)
+    End Sub
+
+    Private Sub SetPolicy(ByVal Key As String, ByVal Name As String, ByVal Value As Integer)
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER" & Key, Name, Value)
+        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE" & Key, Name, Value)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Waits for the running Explorer to end before it starts again.
+        Shell("taskkill /f /im explorer.exe", AppWinStyle.Hide, True)
+        Shell("explorer")
+    End Sub
+
+    Private Sub cmdtaskmanager_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdtaskmanager.Click
+        Shell("taskmgr")
+    End Sub
+
+    Private Sub cmdregedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdregedit.Click
+        Shell("regedit")
+    End Sub
+
+    Private Sub cmdcmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcmd.Click
+        Shell("cmd")
+    End Sub
+
+    Private Sub cmdmsconfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmsconfig.Click
+        Shell("msconfig")
+    End Sub
+
+    Private Sub cmdtaskmanager_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdtaskmanager.MouseHover
+        grouptask.Visible = True
+    End Sub
+
+    Private Sub cmdtaskmanager_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdtaskmanager.MouseLeave
+        grouptask.Visible = False
+    End Sub
+
+    Private Sub cmdregedit_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdregedit.MouseHover
+        groupregedit.Visible = True
+    End Sub
+
+    Private Sub cmdregedit_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdregedit.MouseLeave
+        groupregedit.Visible = False
+    End Sub
+
+    Private Sub cmdcmd_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcmd.MouseHover
+        groupcmd.Visible = True
+    End Sub
+
+    Private Sub cmdcmd_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcmd.MouseLeave
+        groupcmd.Visible = False
+    End Sub
+
+    Private Sub cmdmsconfig_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmsconfig.MouseHover
+        groupmsconfig.Visible = True
+    End Sub
+
+    Private Sub cmdmsconfig_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmsconfig.MouseLeave
+        groupmsconfig.Visible = False
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub HowToToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToToolStripMenuItem.Click
+        MsgBox("System Editor: scan for disabled settings, check the settings you want, then Disable or Enable them and restart Explorer." & vbCrLf & _
+            "Realtime Function: watch the settings chosen in Settings, and heal them with Automatic Heal." & vbCrLf & _
+            "Windows Functions and Other Tools: start Windows tools, time a shutdown or restart, manage processes and see system information.", , "How to")
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox("CALRENO System Utilities" & vbCrLf & "Finds, disables and enables the registry policies that disable Windows tools, and watches them in real time.", , "About")
+    End Sub
 End Class

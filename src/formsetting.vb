@@ -141,23 +141,23 @@ Public Class formsetting
             My.Settings.trayitem = False
         End If
 
-        ' Startup and auto-heal use the same Run value, named after the window title, so they
-        ' share a single registry entry.
         If chkstartup.Checked = True Then
             My.Settings.startup = True
-            AddStartup(Me.Text, Application.ExecutablePath)
         Else
             My.Settings.startup = False
-            RemoveStartup(Me.Text)
         End If
 
-        ' This block runs after the startup block and writes the same entry, so auto-heal has the
-        ' final say. With startup checked and auto-heal unchecked, the entry is removed.
         If chkautoheal.Checked = True Then
             My.Settings.autoheal = True
-            AddStartup(Me.Text, Application.ExecutablePath)
         Else
             My.Settings.autoheal = False
+        End If
+
+        ' Startup and auto-heal use the same Run value, named after the window title, so they
+        ' share a single registry entry: it stays while either is checked.
+        If chkstartup.Checked = True Or chkautoheal.Checked = True Then
+            AddStartup(Me.Text, Application.ExecutablePath)
+        Else
             RemoveStartup(Me.Text)
         End If
 

@@ -33,8 +33,21 @@ Public Class frmProcessAffinity
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sets the selected process's affinity mask: bit n for each ticked CPU n.
+    ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-
+        Try
+            Dim iProcID As Integer = Integer.Parse(frmMain.lvwProcess.SelectedItems.Item(0).SubItems(1).Text)
+            Dim chkCPUs() As CheckBox = {chkCPU0, chkCPU1, chkCPU2, chkCPU3, chkCPU4, chkCPU5, chkCPU6, chkCPU7}
+            Dim iMask As Integer = 0
+            For i As Integer = 0 To chkCPUs.Length - 1
+                If chkCPUs(i).Checked = True Then iMask = iMask Or (1 << i)
+            Next
+            Process.GetProcessById(iProcID).ProcessorAffinity = New IntPtr(iMask)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
 End Class
