@@ -15,7 +15,7 @@ Public Class frmProcessProperties
             lblFileDescription.Text = Info.FileDescription
             lblProcessIDInfo.Text = Proc.Id
             lblStartTimeInfo.Text = Proc.StartTime
-            picProcess.Image = Icon.ExtractAssociatedIcon(sPath).ToBitmap()
+            picProcess.Image = System.Drawing.Icon.ExtractAssociatedIcon(sPath).ToBitmap()
             txtFilePath.Text = sPath
             lblCompanyInfo.Text = Info.CompanyName
             lblVersionInfo.Text = Info.FileVersion

@@ -72,7 +72,7 @@ Public Class ProcessManagerTests
                       Sleeper.WaitForExit()
                       Errors.AddRange(Answering(Sub() Raise(Affinity.btnOK)))
                   End Sub)
-        Assert.Equal(Math.Min(Environment.ProcessorCount, 8), Cores)
+        Assert.Equal(If(Environment.ProcessorCount > 8, 0, Environment.ProcessorCount), Cores)
         Assert.Single(Errors)
     End Sub
 
