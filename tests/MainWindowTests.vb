@@ -194,6 +194,7 @@ Public Class MainWindowTests
         Raise(Main.cmdshutdown)
         Assert.Equal({"shutdown -s -f -t 5415"}, Started(1))
         Raise(Main.cmdrestart)
+        Started(2)
         Raise(Main.cmdcancel)
         Assert.Equal({"shutdown -s -f -t 5415", "shutdown -r -f -t 5415", "shutdown -a"}, Started(3))
         Main.txtjam.Text = "24"
