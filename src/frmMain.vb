@@ -3,6 +3,9 @@
 ''' </summary>
 Public Class frmMain
 
+    ' This program's session, read once rather than for every row.
+    Private ReadOnly OwnSession As Integer = Process.GetCurrentProcess().SessionId
+
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call ListProcesses()
         Call tProcs.Start()
@@ -25,7 +28,7 @@ Public Class frmMain
     Private Sub AddProcess(ByVal Proc As Process)
         Try
             Dim Item As New ListViewItem(New String() {Proc.ProcessName, Proc.Id.ToString()})
-            If Proc.SessionId = Process.GetCurrentProcess().SessionId Then
+            If Proc.SessionId = OwnSession Then
                 Item.BackColor = frmPreferences.picOwnProc.BackColor
             End If
             lvwProcess.Items.Add(Item)
