@@ -21,6 +21,7 @@ Public Class frmProcessProperties
             lblVersionInfo.Text = Info.FileVersion
             lblCopyrightInfo.Text = Info.LegalCopyright
             lblLastModifiedInfo.Text = System.IO.File.GetLastWriteTime(sPath)
+            lblFileSizeInfo.Text = New System.IO.FileInfo(sPath).Length
 
             ' Modules
             For Each ProcModule As ProcessModule In Proc.Modules

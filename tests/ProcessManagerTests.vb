@@ -50,10 +50,11 @@ Public Class ProcessManagerTests
                   Sub(Dialog)
                       Dim Properties As LanvaDor.frmProcessProperties = Dialog
                       Shown = {Properties.lblProcessName.Text, Properties.lblProcessIDInfo.Text, Properties.txtFilePath.Text,
-                               Properties.lblModCount.Text, Properties.lvwModules.Items.Count, Properties.lblCountInfo.Text}
+                               Properties.lblFileSizeInfo.Text, Properties.lblModCount.Text, Properties.lvwModules.Items.Count, Properties.lblCountInfo.Text}
                   End Sub)
         Dim Modules As Integer = Sleeper.Modules.Count
-        Assert.Equal({"sleep", Sleeper.Id.ToString(), Sleeper.MainModule.FileName, Modules.ToString(), Modules.ToString(), "1"}, Shown)
+        Assert.Equal({"sleep", Sleeper.Id.ToString(), Sleeper.MainModule.FileName,
+                      New IO.FileInfo(Sleeper.MainModule.FileName).Length.ToString(), Modules.ToString(), Modules.ToString(), "1"}, Shown)
     End Sub
 
     <Fact>
