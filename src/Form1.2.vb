@@ -49,10 +49,9 @@ Partial Public Class Form1
         sregedit = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", _
                 "DisableRegistryTools", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", _
                 "DisableRegistryTools", Nothing)
-        ' The two policy values are added, so the test holds only when their sum is 2. For
-        ' example, 1 under the user key plus 1 under the machine key gives 2 and is counted, while
-        ' 1 in just one of them gives 1 and is not. Every policy check below uses this same sum.
-        If sregedit = 2 Then
+        ' The two policy values are added, so the test holds when either of them is set: 1 under
+        ' the user key, the machine key or both is counted. Every policy check below uses this sum.
+        If sregedit > 0 Then
             ' Setting Checked raises CheckedChanged only when the box's state actually changes.
             ' For the boxes that have toggle handlers, that change flips their Boolean field too.
             chkregedit.Checked = True
@@ -65,7 +64,7 @@ Partial Public Class Form1
         staskmanager = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", _
                 "DisableTaskMgr", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", _
                 "DisableTaskMgr", Nothing)
-        If staskmanager = 2 Then
+        If staskmanager > 0 Then
             chktaskmanager.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -76,7 +75,7 @@ Partial Public Class Form1
         scmd = Registry.GetValue("HKEY_CURRENT_USER\Software\Policies\Microsoft\Windows\System", _
                 "DisableCMD", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Policies\Microsoft\Windows\System", _
                 "DisableCMD", Nothing)
-        If scmd = 2 Then
+        If scmd > 0 Then
             chkcmd.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -87,7 +86,7 @@ Partial Public Class Form1
         sfolderoption = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
               "NoFolderOptions", Nothing) + Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
               "NoFolderOptions", Nothing)
-        If sfolderoption = 2 Then
+        If sfolderoption > 0 Then
             chkfolderoption.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -98,7 +97,7 @@ Partial Public Class Form1
         sdisplayproperties = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", _
                 "NoDispCPL", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", _
                 "NoDispCPL", Nothing)
-        If sdisplayproperties = 2 Then
+        If sdisplayproperties > 0 Then
             chkdisplayprop.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -109,7 +108,7 @@ Partial Public Class Form1
         scontrolpanel = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoControlPanel", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoControlPanel", Nothing)
-        If scontrolpanel = 2 Then
+        If scontrolpanel > 0 Then
             chkcontrolpanel.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -120,7 +119,7 @@ Partial Public Class Form1
         slogoff = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "StartMenuLogOff", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "StartMenuLogOff", Nothing)
-        If slogoff = 2 Then
+        If slogoff > 0 Then
             chklogoff.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -131,7 +130,7 @@ Partial Public Class Form1
         sshutdown = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                                 "NoClose", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                                 "NoClose", Nothing)
-        If sshutdown = 2 Then
+        If sshutdown > 0 Then
             chkshutdown.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -142,7 +141,7 @@ Partial Public Class Form1
         srun = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoRun", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoRun", Nothing)
-        If srun = 2 Then
+        If srun > 0 Then
             chkrun.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -153,7 +152,7 @@ Partial Public Class Form1
         srecentdoc = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoRecentDocsMenu", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoRecentDocsMenu", Nothing)
-        If srecentdoc = 2 Then
+        If srecentdoc > 0 Then
             chkrecentdoc.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -164,7 +163,7 @@ Partial Public Class Form1
         sdesktopitem = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoDesktop", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoDesktop", Nothing)
-        If sdesktopitem = 2 Then
+        If sdesktopitem > 0 Then
             chkdesktopitem.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -175,7 +174,7 @@ Partial Public Class Form1
         swinkey = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoWinKeys", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoWinKeys", Nothing)
-        If swinkey = 2 Then
+        If swinkey > 0 Then
             chkwinkey.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -186,7 +185,7 @@ Partial Public Class Form1
         sfind = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoFind", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoFind", Nothing)
-        If sfind = 2 Then
+        If sfind > 0 Then
             chkfind.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -196,8 +195,8 @@ Partial Public Class Form1
         'scan hidden
         shidden = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", _
                 "Hidden", Nothing)
-        ' Only the user key is read here, and the setting counts when its value is 2, not when a
-        ' sum of two values is 2.
+        ' Only the user key is read here, with no sum of two values, and the setting counts when
+        ' its value is 2.
         If shidden = 2 Then
             chkhidden.Checked = True
             jmldisable = Val(jmldisable) + 1
@@ -221,7 +220,7 @@ Partial Public Class Form1
         shelpandsupport = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoSMHelp", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoSMHelp", Nothing)
-        If shelpandsupport = 2 Then
+        If shelpandsupport > 0 Then
             chkhelp.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -232,7 +231,7 @@ Partial Public Class Form1
         staskbarsetting = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoSetTaskbar", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoSetTaskbar", Nothing)
-        If staskbarsetting = 2 Then
+        If staskbarsetting > 0 Then
             chktaskbar.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -244,7 +243,7 @@ Partial Public Class Form1
         sexpcontext = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoViewContextMenu", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoViewContextMenu", Nothing)
-        If sexpcontext = 2 Then
+        If sexpcontext > 0 Then
             chkexcontext.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -255,7 +254,7 @@ Partial Public Class Form1
         staskcontext = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoTrayContextMenu", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoTrayContextMenu", Nothing)
-        If staskcontext = 2 Then
+        If staskcontext > 0 Then
             chktaskbarconmenu.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -266,7 +265,7 @@ Partial Public Class Form1
         sSettinganbyk = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
               "NoSetFolders", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
               "NoSetFolders", Nothing)
-        If sSettinganbyk = 2 Then
+        If sSettinganbyk > 0 Then
             chksettinganbyk.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else
@@ -277,7 +276,7 @@ Partial Public Class Form1
         strayitem = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoTrayItemsDisplay", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", _
                 "NoTrayItemsDisplay", Nothing)
-        If strayitem = 2 Then
+        If strayitem > 0 Then
             chktrayitem.Checked = True
             jmldisable = Val(jmldisable) + 1
         Else

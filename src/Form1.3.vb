@@ -9,13 +9,12 @@ Partial Public Class Form1
 
         ' Each policy value is read from both hives and added together. GetValue gives Nothing
         ' when the key or value is absent, and late-bound addition treats that as zero. A warning
-        ' needs a sum of exactly 2, for example 1 in both hives. A 1 in only one hive sums to 1,
-        ' which neither warns nor re-arms.
+        ' needs a sum above 0, so a 1 in either hive or in both warns.
         sregedit = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableRegistryTools", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableRegistryTools", Nothing)
         ' This is edge-triggered: rt1 allows one warning, and only a sum of 0 re-arms it. While
         ' the policy stays set, later ticks stay silent. The per-tool setting suppresses both the
         ' warning and the counter.
-        If sregedit = 2 And rt1 = True And My.Settings.regedit = True Then
+        If sregedit > 0 And rt1 = True And My.Settings.regedit = True Then
             ' The flag is cleared before the MsgBox, which blocks until dismissed, so this
             ' detection is already recorded as warned.
             rt1 = False
@@ -33,7 +32,7 @@ Partial Public Class Form1
         End If
 
         staskmanager = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableTaskMgr", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableTaskMgr", Nothing)
-        If staskmanager = 2 And rt2 = True And My.Settings.taskmanager = True Then
+        If staskmanager > 0 And rt2 = True And My.Settings.taskmanager = True Then
             rt2 = False
             chktaskmanager.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -45,7 +44,7 @@ Partial Public Class Form1
         End If
 
         scmd = Registry.GetValue("HKEY_CURRENT_USER\Software\Policies\Microsoft\Windows\System", "DisableCMD", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Policies\Microsoft\Windows\System", "DisableCMD", Nothing)
-        If scmd = 2 And rt3 = True And My.Settings.cmd = True Then
+        If scmd > 0 And rt3 = True And My.Settings.cmd = True Then
             rt3 = False
             chkcmd.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -57,7 +56,7 @@ Partial Public Class Form1
         End If
 
         sfolderoption = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFolderOptions", Nothing) + Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFolderOptions", Nothing)
-        If sfolderoption = 2 And rt4 = True And My.Settings.folderoption = True Then
+        If sfolderoption > 0 And rt4 = True And My.Settings.folderoption = True Then
             rt4 = False
             chkfolderoption.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -69,7 +68,7 @@ Partial Public Class Form1
         End If
 
         sdisplayproperties = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", Nothing)
-        If sdisplayproperties = 2 And rt5 = True And My.Settings.displayprop = True Then
+        If sdisplayproperties > 0 And rt5 = True And My.Settings.displayprop = True Then
             rt5 = False
             chkdisplayprop.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -81,7 +80,7 @@ Partial Public Class Form1
         End If
 
         scontrolpanel = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoControlPanel", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoControlPanel", Nothing)
-        If scontrolpanel = 2 And rt6 = True And My.Settings.controlpanel = True Then
+        If scontrolpanel > 0 And rt6 = True And My.Settings.controlpanel = True Then
             rt6 = False
             chkcontrolpanel.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -93,7 +92,7 @@ Partial Public Class Form1
         End If
 
         slogoff = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "StartMenuLogOff", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "StartMenuLogOff", Nothing)
-        If slogoff = 2 And rt7 = True And My.Settings.logoff = True Then
+        If slogoff > 0 And rt7 = True And My.Settings.logoff = True Then
             rt7 = False
             chklogoff.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -105,7 +104,7 @@ Partial Public Class Form1
         End If
 
         sshutdown = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoClose", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoClose", Nothing)
-        If sshutdown = 2 And rt8 = True And My.Settings.shutdown = True Then
+        If sshutdown > 0 And rt8 = True And My.Settings.shutdown = True Then
             rt8 = False
             chkshutdown.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -117,7 +116,7 @@ Partial Public Class Form1
         End If
 
         srun = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRun", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRun", Nothing)
-        If srun = 2 And rt9 = True And My.Settings.run = True Then
+        If srun > 0 And rt9 = True And My.Settings.run = True Then
             rt9 = False
             chkrun.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -129,7 +128,7 @@ Partial Public Class Form1
         End If
 
         srecentdoc = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRecentDocsMenu", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRecentDocsMenu", Nothing)
-        If srecentdoc = 2 And rt10 = True And My.Settings.recentdoc = True Then
+        If srecentdoc > 0 And rt10 = True And My.Settings.recentdoc = True Then
             rt10 = False
             chkrecentdoc.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -141,7 +140,7 @@ Partial Public Class Form1
         End If
 
         sdesktopitem = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoDesktop", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoDesktop", Nothing)
-        If sdesktopitem = 2 And rt11 = True And My.Settings.desktopitem = True Then
+        If sdesktopitem > 0 And rt11 = True And My.Settings.desktopitem = True Then
             rt11 = False
             chkdesktopitem.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -153,7 +152,7 @@ Partial Public Class Form1
         End If
 
         swinkey = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoWinKeys", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoWinKeys", Nothing)
-        If swinkey = 2 And rt12 = True And My.Settings.winkey = True Then
+        If swinkey > 0 And rt12 = True And My.Settings.winkey = True Then
             rt12 = False
             chkwinkey.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -165,7 +164,7 @@ Partial Public Class Form1
         End If
 
         sfind = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFind", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFind", Nothing)
-        If sfind = 2 And rt13 = True And My.Settings.find = True Then
+        If sfind > 0 And rt13 = True And My.Settings.find = True Then
             rt13 = False
             chkfind.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -177,8 +176,8 @@ Partial Public Class Form1
         End If
 
         ' Unlike the policy checks, this reads only the current user's Explorer setting, with no
-        ' HKLM term. The warning value is 2 and the re-arm value is 0. Any other value, or an
-        ' absent one, leaves rt14 unchanged.
+        ' HKLM term. The warning value is 2, and any other value, such as 1 (shown) or an absent
+        ' one, re-arms rt14.
         shidden = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Hidden", Nothing)
         If shidden = 2 And rt14 = True And My.Settings.hidden = True Then
             rt14 = False
@@ -187,7 +186,7 @@ Partial Public Class Form1
             MsgBox("Attention! Hidden has been Disabled.", , "Realtime scan")
         End If
 
-        If shidden = 0 Then
+        If shidden <> 2 Then
             rt14 = True
         End If
 
@@ -206,7 +205,7 @@ Partial Public Class Form1
         End If
 
         shelpandsupport = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSMHelp", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSMHelp", Nothing)
-        If shelpandsupport = 2 And rt16 = True And My.Settings.helpandsup = True Then
+        If shelpandsupport > 0 And rt16 = True And My.Settings.helpandsup = True Then
             rt16 = False
             chkhelp.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -218,7 +217,7 @@ Partial Public Class Form1
         End If
 
         staskbarsetting = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetTaskbar", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetTaskbar", Nothing)
-        If staskbarsetting = 2 And rt17 = True And My.Settings.taskbarsetting = True Then
+        If staskbarsetting > 0 And rt17 = True And My.Settings.taskbarsetting = True Then
             rt17 = False
             chktaskbar.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -230,7 +229,7 @@ Partial Public Class Form1
         End If
 
         sexpcontext = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoViewContextMenu", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoViewContextMenu", Nothing)
-        If sexpcontext = 2 And rt18 = True And My.Settings.explorerconmenu = True Then
+        If sexpcontext > 0 And rt18 = True And My.Settings.explorerconmenu = True Then
             rt18 = False
             chkexcontext.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -242,7 +241,7 @@ Partial Public Class Form1
         End If
 
         staskcontext = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayContextMenu", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayContextMenu", Nothing)
-        If staskcontext = 2 And rt19 = True And My.Settings.taskbarconmenu = True Then
+        If staskcontext > 0 And rt19 = True And My.Settings.taskbarconmenu = True Then
             rt19 = False
             chktaskbarconmenu.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -256,7 +255,7 @@ Partial Public Class Form1
         ' The message names Control Panel, Printers and Network Connection, which differs from the
         ' value name NoSetFolders. Keep the two in step if either changes.
         sSettinganbyk = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetFolders", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetFolders", Nothing)
-        If sSettinganbyk = 2 And rt20 = True And My.Settings.settinganbyk = True Then
+        If sSettinganbyk > 0 And rt20 = True And My.Settings.settinganbyk = True Then
             rt20 = False
             chksettinganbyk.Checked = True
             jmlreal = Val(jmlreal) + 1
@@ -268,7 +267,7 @@ Partial Public Class Form1
         End If
 
         strayitem = Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayItemsDisplay", Nothing) + Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayItemsDisplay", Nothing)
-        If strayitem = 2 And rt21 = True And My.Settings.trayitem = True Then
+        If strayitem > 0 And rt21 = True And My.Settings.trayitem = True Then
             rt21 = False
             chktrayitem.Checked = True
             jmlreal = Val(jmlreal) + 1

@@ -10,11 +10,10 @@ Partial Public Class Form1
     Private Sub timerheal_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerheal.Tick
         'Disable Registry Editor'
         sregedit = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableRegistryTools", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableRegistryTools", Nothing)
-        ' The repair runs only when the two hive values add up to 2. For example, 1 in HKCU plus 1
-        ' in HKLM gives 2. A 1 in one hive with the other value absent gives 1, and neither hive
-        ' is written. The comparison with 2 works because VB converts the stored string to a
+        ' The repair runs when the two hive values add up to more than 0, so a 1 in either hive
+        ' resets both. The comparison with 0 works because VB converts the stored string to a
         ' number.
-        If sregedit = 2 And My.Settings.regedit = True Then
+        If sregedit > 0 And My.Settings.regedit = True Then
             ' HKCU is written before HKLM. If the HKLM write throws, the HKCU value has already
             ' been reset and the count below is not raised. Every two-hive check keeps this order
             ' except Folder Option.
@@ -29,7 +28,7 @@ Partial Public Class Form1
 
         'Disable Task Manager'
         staskmanager = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableTaskMgr", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableTaskMgr", Nothing)
-        If staskmanager = 2 And My.Settings.taskmanager = True Then
+        If staskmanager > 0 And My.Settings.taskmanager = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableTaskMgr", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableTaskMgr", 0)
             jmlreal = Val(jmlreal) + 1
@@ -38,7 +37,7 @@ Partial Public Class Form1
 
         'Disable CMD'
         scmd = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Policies\Microsoft\Windows\System", "DisableCMD", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Policies\Microsoft\Windows\System", "DisableCMD", Nothing)
-        If scmd = 2 And My.Settings.cmd = True Then
+        If scmd > 0 And My.Settings.cmd = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Policies\Microsoft\Windows\System", "DisableCMD", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Policies\Microsoft\Windows\System", "DisableCMD", 0)
             jmlreal = Val(jmlreal) + 1
@@ -49,7 +48,7 @@ Partial Public Class Form1
         sfolderoption = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFolderOptions", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFolderOptions", Nothing)
         ' This check reads and writes HKLM before HKCU, the reverse of the other checks. A failure
         ' on the first write here leaves HKCU unchanged.
-        If sfolderoption = 2 And My.Settings.folderoption = True Then
+        If sfolderoption > 0 And My.Settings.folderoption = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFolderOptions", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFolderOptions", 0)
             jmlreal = Val(jmlreal) + 1
@@ -58,7 +57,7 @@ Partial Public Class Form1
 
         'Disable Display Properties'
         sdisplayproperties = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", Nothing)
-        If sdisplayproperties = 2 And My.Settings.displayprop = True Then
+        If sdisplayproperties > 0 And My.Settings.displayprop = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\System", "NoDispCPL", 0)
             jmlreal = Val(jmlreal) + 1
@@ -67,7 +66,7 @@ Partial Public Class Form1
 
         'Disable Control Panel'
         scontrolpanel = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoControlPanel", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoControlPanel", Nothing)
-        If scontrolpanel = 2 And My.Settings.controlpanel = True Then
+        If scontrolpanel > 0 And My.Settings.controlpanel = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoControlPanel", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoControlPanel", 0)
             jmlreal = Val(jmlreal) + 1
@@ -77,7 +76,7 @@ Partial Public Class Form1
 
         'Disable Log Off'
         slogoff = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "StartMenuLogOff", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "StartMenuLogOff", Nothing)
-        If slogoff = 2 And My.Settings.logoff = True Then
+        If slogoff > 0 And My.Settings.logoff = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "StartMenuLogOff", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "StartMenuLogOff", 0)
             jmlreal = Val(jmlreal) + 1
@@ -86,7 +85,7 @@ Partial Public Class Form1
 
         'Disable Shut Down'
         sshutdown = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoClose", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoClose", Nothing)
-        If sshutdown = 2 And My.Settings.shutdown = True Then
+        If sshutdown > 0 And My.Settings.shutdown = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoClose", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoClose", 0)
             jmlreal = Val(jmlreal) + 1
@@ -95,7 +94,7 @@ Partial Public Class Form1
 
         'Disable Run'
         srun = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRun", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRun", Nothing)
-        If srun = 2 And My.Settings.run = True Then
+        If srun > 0 And My.Settings.run = True Then
 
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRun", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRun", 0)
@@ -105,7 +104,7 @@ Partial Public Class Form1
 
         'Disable Recent Document'
         srecentdoc = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRecentDocsMenu", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRecentDocsMenu", Nothing)
-        If srecentdoc = 2 And My.Settings.recentdoc = True Then
+        If srecentdoc > 0 And My.Settings.recentdoc = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRecentDocsMenu", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoRecentDocsMenu", 0)
             jmlreal = Val(jmlreal) + 1
@@ -114,7 +113,7 @@ Partial Public Class Form1
 
         'Disable Desktop + IconS'
         sdesktopitem = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoDesktop", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoDesktop", Nothing)
-        If sdesktopitem = 2 And My.Settings.desktopitem = True Then
+        If sdesktopitem > 0 And My.Settings.desktopitem = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoDesktop", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoDesktop", 0)
             jmlreal = Val(jmlreal) + 1
@@ -123,7 +122,7 @@ Partial Public Class Form1
 
         'Disable Win Logo Key'
         swinkey = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoWinKeys", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoWinKeys", Nothing)
-        If swinkey = 2 And My.Settings.winkey = True Then
+        If swinkey > 0 And My.Settings.winkey = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoWinKeys", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoWinKeys", 0)
             jmlreal = Val(jmlreal) + 1
@@ -132,7 +131,7 @@ Partial Public Class Form1
 
         'Disable Find'
         sfind = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFind", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFind", Nothing)
-        If sfind = 2 And My.Settings.find = True Then
+        If sfind > 0 And My.Settings.find = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFind", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoFind", 0)
             jmlreal = Val(jmlreal) + 1
@@ -162,7 +161,7 @@ Partial Public Class Form1
 
         'Disable Help And Support'
         shelpandsupport = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSMHelp", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSMHelp", Nothing)
-        If shelpandsupport = 2 And My.Settings.helpandsup = True Then
+        If shelpandsupport > 0 And My.Settings.helpandsup = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSMHelp", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSMHelp", 0)
             jmlreal = Val(jmlreal) + 1
@@ -171,7 +170,7 @@ Partial Public Class Form1
 
         'Disable Task Bar Setting'
         staskbarsetting = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetTaskbar", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetTaskbar", Nothing)
-        If staskbarsetting = 2 And My.Settings.taskbarsetting = True Then
+        If staskbarsetting > 0 And My.Settings.taskbarsetting = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetTaskbar", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetTaskbar", 0)
             jmlreal = Val(jmlreal) + 1
@@ -180,7 +179,7 @@ Partial Public Class Form1
 
         'Disable Explorer Context Menu'
         sexpcontext = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoViewContextMenu", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoViewContextMenu", Nothing)
-        If sexpcontext = 2 And My.Settings.explorerconmenu = True Then
+        If sexpcontext > 0 And My.Settings.explorerconmenu = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoViewContextMenu", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoViewContextMenu", 0)
             jmlreal = Val(jmlreal) + 1
@@ -189,7 +188,7 @@ Partial Public Class Form1
 
         'Disable Task Bar Context Menu'
         staskcontext = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayContextMenu", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayContextMenu", Nothing)
-        If staskcontext = 2 And My.Settings.taskbarconmenu = True Then
+        If staskcontext > 0 And My.Settings.taskbarconmenu = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayContextMenu", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayContextMenu", 0)
             jmlreal = Val(jmlreal) + 1
@@ -199,7 +198,7 @@ Partial Public Class Form1
         'Disable Change Folder View Setting'
         sSettinganbyk = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetFolders", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetFolders", Nothing)
         ' The setting name matches the variable name. The registry value checked is NoSetFolders.
-        If sSettinganbyk = 2 And My.Settings.settinganbyk = True Then
+        If sSettinganbyk > 0 And My.Settings.settinganbyk = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetFolders", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoSetFolders", 0)
             jmlreal = Val(jmlreal) + 1
@@ -208,7 +207,7 @@ Partial Public Class Form1
 
         'Disable Tray Item'
         strayitem = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayItemsDisplay", Nothing) + Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayItemsDisplay", Nothing)
-        If strayitem = 2 And My.Settings.trayitem = True Then
+        If strayitem > 0 And My.Settings.trayitem = True Then
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayItemsDisplay", 0)
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "NoTrayItemsDisplay", 0)
             jmlreal = Val(jmlreal) + 1

@@ -175,15 +175,17 @@ Public Class formsetting
         ' Nothing handles that here, so the error reaches Button1_Click.
         With Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             .SetValue(Name, Path, Microsoft.Win32.RegistryValueKind.String)
+            .Close()
         End With
     End Sub
 
     Public Shared Sub RemoveStartup(ByVal Name As String)
-        ' DeleteValue throws when the value does not exist. Jumping to L0 makes removing an absent
-        ' entry, or a failed key open, a silent no-op.
+        ' DeleteValue is told not to throw when the value does not exist, so the key is closed
+        ' then too. Jumping to L0 makes a failed key open a silent no-op.
         On Error GoTo L0
         With Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
-            .DeleteValue(Name)
+            .DeleteValue(Name, False)
+            .Close()
         End With
 L0:
     End Sub

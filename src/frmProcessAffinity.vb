@@ -18,16 +18,16 @@ Public Class frmProcessAffinity
                 Case 3 : chkCPU0.Enabled = True : chkCPU1.Enabled = True : chkCPU2.Enabled = True
                 Case 4
                     chkCPU0.Enabled = True : chkCPU1.Enabled = True : chkCPU2.Enabled = True : chkCPU3.Enabled = True
-                    ' Only the four-core case reads the process affinity mask.
-                    Select Case Proc.ProcessorAffinity
-                        Case 10
-                            chkCPU0.Checked = True
-                    End Select
                 Case 5 : chkCPU0.Enabled = True : chkCPU1.Enabled = True : chkCPU2.Enabled = True : chkCPU3.Enabled = True : chkCPU4.Enabled = True
                 Case 6 : chkCPU0.Enabled = True : chkCPU1.Enabled = True : chkCPU2.Enabled = True : chkCPU3.Enabled = True : chkCPU4.Enabled = True : chkCPU5.Enabled = True
                 Case 7 : chkCPU0.Enabled = True : chkCPU1.Enabled = True : chkCPU2.Enabled = True : chkCPU3.Enabled = True : chkCPU4.Enabled = True : chkCPU5.Enabled = True : chkCPU6.Enabled = True
                 Case 8 : chkCPU0.Enabled = True : chkCPU1.Enabled = True : chkCPU2.Enabled = True : chkCPU3.Enabled = True : chkCPU4.Enabled = True : chkCPU5.Enabled = True : chkCPU6.Enabled = True : chkCPU7.Enabled = True
             End Select
+            ' Box CPU n, where enabled, is ticked when bit n of the process's affinity mask is set.
+            Dim chkCPUs() As CheckBox = {chkCPU0, chkCPU1, chkCPU2, chkCPU3, chkCPU4, chkCPU5, chkCPU6, chkCPU7}
+            For i As Integer = 0 To chkCPUs.Length - 1
+                If chkCPUs(i).Enabled = True And (Proc.ProcessorAffinity.ToInt64() And (1L << i)) <> 0 Then chkCPUs(i).Checked = True
+            Next
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

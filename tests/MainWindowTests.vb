@@ -54,15 +54,15 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub ScanCountsWhatBothHivesOrTheExplorerValuesDisable()
+    Public Sub ScanCountsWhatEitherHiveOrTheExplorerValuesDisable()
         SetBoth(Sys, "DisableRegistryTools", 1)
         Registry.SetValue("HKEY_CURRENT_USER" & Sys, "DisableTaskMgr", 1)
         Registry.SetValue(Adv, "Hidden", 2)
         Registry.SetValue(Adv, "HideFileExt", 1)
         Dim Main As LanvaDor.Form1 = Opened()
         Assert.Equal({"Scan Completed"}, Answering(Sub() Raise(Main.cmdscan)))
-        Assert.Equal("3", Main.lbljumlahdisable.Text)
-        Assert.Equal({True, False, True, True}, {Main.chkregedit.Checked, Main.chktaskmanager.Checked, Main.chkhidden.Checked, Main.chkfileext.Checked})
+        Assert.Equal("4", Main.lbljumlahdisable.Text)
+        Assert.Equal({True, True, True, True}, {Main.chkregedit.Checked, Main.chktaskmanager.Checked, Main.chkhidden.Checked, Main.chkfileext.Checked})
         Assert.Equal(CStr(Date.Today), Main.lbltgl.Text)
         Assert.Equal(CStr(Date.Today), Opened().lbltgl.Text)
     End Sub
@@ -114,11 +114,16 @@ Public Class MainWindowTests
         LanvaDor.My.MySettings.Default.taskmanager = False
         Dim Main As LanvaDor.Form1 = Opened()
         Assert.Equal({"Realtime Scan Activated"}, Answering(Sub() Raise(Main.cmdrealscan)))
-        SetBoth(Sys, "DisableRegistryTools", 1)
+        Registry.SetValue("HKEY_LOCAL_MACHINE" & Sys, "DisableRegistryTools", 1)
         SetBoth(Sys, "DisableTaskMgr", 1)
-        Assert.Equal({"Attention! Regedit has been Disabled."}, Answering(Sub() Pump(1000)))
+        Registry.SetValue(Adv, "Hidden", 2)
+        Assert.Equal({"Attention! Regedit has been Disabled.", "Attention! Hidden has been Disabled."}, Answering(Sub() Pump(1000)))
+        Registry.SetValue(Adv, "Hidden", 1)
         Assert.Empty(Answering(Sub() Pump(500)))
-        Assert.Equal("1", Main.lbljumlahreal.Text)
+        ' Shown again, then hidden again: warned again.
+        Registry.SetValue(Adv, "Hidden", 2)
+        Assert.Equal({"Attention! Hidden has been Disabled."}, Answering(Sub() Pump(1000)))
+        Assert.Equal("3", Main.lbljumlahreal.Text)
         Assert.Equal({"Realtime Scan Stopped"}, Answering(Sub() Raise(Main.cmdrealscan)))
         Assert.False(Main.timerscan.Enabled)
     End Sub
@@ -126,7 +131,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub RealtimeHealResetsEachWatchedSetting()
         LanvaDor.My.MySettings.Default.taskmanager = False
-        SetBoth(Sys, "DisableRegistryTools", 1)
+        Registry.SetValue("HKEY_CURRENT_USER" & Sys, "DisableRegistryTools", 1)
         SetBoth(Sys, "DisableTaskMgr", 1)
         Registry.SetValue(Adv, "Hidden", 2)
         Dim Main As LanvaDor.Form1 = Opened()
