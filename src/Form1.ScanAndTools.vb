@@ -293,10 +293,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdshutdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdshutdown.Click
-        ' The string "86400" is converted to a number, so the comparison is numeric. The limit is
-        ' 24 hours in seconds. For example, 23 h 59 m 60 s equals exactly 86400 and is allowed,
-        ' while 24 h 0 m 1 s equals 86401 and is refused.
-        If (Val(txtjam.Text) * 3600 + Val(txtmenit.Text) * 60 + Val(txtdetik.Text)) > "86400" Then
+        ' The limit is 24 hours in seconds. For example, 23 h 59 m 60 s equals exactly 86400 and is
+        ' allowed, while 24 h 0 m 1 s equals 86401 and is refused.
+        If (Val(txtjam.Text) * 3600 + Val(txtmenit.Text) * 60 + Val(txtdetik.Text)) > 86400 Then
             MsgBox("You can't set more than 24 hours")
         Else
             ' The command that runs is the label text built by the TextChanged handlers, not a
@@ -312,7 +311,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdrestart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdrestart.Click
-        If (Val(txtjam.Text) * 3600 + Val(txtmenit.Text) * 60 + Val(txtdetik.Text)) > "86400" Then
+        If (Val(txtjam.Text) * 3600 + Val(txtmenit.Text) * 60 + Val(txtdetik.Text)) > 86400 Then
             MsgBox("You can't set more than 24 hours")
         Else
             ' Same check as the shutdown button, but this runs the restart command held in
