@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main window's jobs, each through Form1's own controls.
+''' What the main window does, each through Form1's own controls.
 ''' </summary>
 Public Class MainWindowTests
     Inherits Fresh

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The Process Manager's jobs, opened from the main window's Start Process Manager.
+''' What the Process Manager does, opened from the main window's Start Process Manager.
 ''' </summary>
 Public Class ProcessManagerTests
     Inherits Fresh
